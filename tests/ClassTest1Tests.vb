@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports MyClassLibrary
 Imports Xunit
 
-' Forms under Mono share one toolkit thread; tests run one at a time.
+' The form tests share Mono's one Windows Forms toolkit; all tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class ClassTest1Tests
