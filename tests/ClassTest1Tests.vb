@@ -32,6 +32,31 @@ Public Class ClassTest1Tests
             Assert.Equal(ldteBirth.ToString("d"), lobjBoxes("txtBirthday").Text)
             Assert.Equal(5000000L.ToString("c"), lobjBoxes("txtIncome").Text)
             Assert.Equal("30", lobjBoxes("lblAge").Text)
+
+            ' The currency text shown is written again, with no message, and read back as the same amount.
+            Assert.Equal(0, fncPressClosingMessages(CType(lobjBoxes("btnSet"), Button)))
+            CType(lobjBoxes("btnClear"), Button).PerformClick()
+            CType(lobjBoxes("btnGet"), Button).PerformClick()
+            Assert.Equal(5000000L.ToString("c"), lobjBoxes("txtIncome").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub frmMain_WriteAfterClearIsTurnedAwayAndKeepsEarlierValues()
+        Using lobjForm As New ClassTest1.frmMain
+            lobjForm.Show()
+            Dim lobjBoxes As Control.ControlCollection = lobjForm.Controls
+            lobjBoxes("txtFamilyName").Text = "山田"
+            lobjBoxes("txtBirthday").Text = Today.AddYears(-30).ToString("d")
+            lobjBoxes("txtIncome").Text = "5000000"
+            CType(lobjBoxes("btnSet"), Button).PerformClick()
+
+            CType(lobjBoxes("btnClear"), Button).PerformClick()
+            Assert.NotEqual(0, fncPressClosingMessages(CType(lobjBoxes("btnSet"), Button)))
+
+            CType(lobjBoxes("btnGet"), Button).PerformClick()
+            Assert.Equal("山田", lobjBoxes("txtFamilyName").Text)
+            Assert.Equal(5000000L.ToString("c"), lobjBoxes("txtIncome").Text)
         End Using
     End Sub
 

@@ -33,12 +33,34 @@ Public Class ClassTest2Tests
             Assert.Equal(300000L.ToString("c"), lobjBoxes("txtSalary").Text)
             Assert.Equal(500000L.ToString("c"), lobjBoxes("txtBonus").Text)
 
-            ' The currency text shown is written again and read back as the same amounts.
-            CType(lobjBoxes("btnSet"), Button).PerformClick()
+            ' The currency text shown is written again, with no message, and read back as the same amounts.
+            Assert.Equal(0, fncPressClosingMessages(CType(lobjBoxes("btnSet"), Button)))
             CType(lobjBoxes("btnClear"), Button).PerformClick()
             CType(lobjBoxes("btnGet"), Button).PerformClick()
             Assert.Equal(300000L.ToString("c"), lobjBoxes("txtSalary").Text)
             Assert.Equal(500000L.ToString("c"), lobjBoxes("txtBonus").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub frmMain_WriteWithEmptyOrNonNumericBoxesIsTurnedAway()
+        Using lobjForm As New ClassTest2.frmMain
+            lobjForm.Show()
+            Dim lobjBoxes As Control.ControlCollection = lobjForm.Controls
+            Dim lobjSet As Button = CType(lobjBoxes("btnSet"), Button)
+
+            ' Nothing typed: the birthday, salary and bonus boxes are empty.
+            lobjBoxes("txtFamilyName").Text = "佐藤"
+            Assert.NotEqual(0, fncPressClosingMessages(lobjSet))
+
+            lobjBoxes("txtBirthday").Text = Today.AddYears(-40).ToString("d")
+            lobjBoxes("txtSalary").Text = "abc"
+            lobjBoxes("txtBonus").Text = "500000"
+            Assert.NotEqual(0, fncPressClosingMessages(lobjSet))
+            Assert.Equal("", lobjBoxes("txtSalary").Text)
+
+            CType(lobjBoxes("btnGet"), Button).PerformClick()
+            Assert.Equal("", lobjBoxes("txtFamilyName").Text)
         End Using
     End Sub
 

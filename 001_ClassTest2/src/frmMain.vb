@@ -19,7 +19,7 @@ Public Class frmMain
             .pstrDepartment = txtDepartment.Text
             .pstrPost = txtPost.Text
             ' Parses with the current culture; text that is not a date throws FormatException,
-            ' which txtBirthday_Validating screens out when focus leaves the box.
+            ' which txtBirthday_Validating screens out when focus leaves the box and before a write.
             .pdteBirthday = Date.Parse(txtBirthday.Text)
             ' Currency style accepts the "c" text that mprcPropertyGet writes back, so under ja-JP
             ' "¥1,234" parses to 1234.
@@ -80,7 +80,7 @@ Public Class frmMain
     '　備考：   なし
     '*********************************************************************************
     Private Sub btnSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSet.Click
-        mprcPropertySet()
+        If Me.ValidateChildren() Then mprcPropertySet()
     End Sub
 
     '*********************************************************************************
@@ -135,6 +135,24 @@ Public Class frmMain
             e.Cancel = True
         End Try
 
+    End Sub
+
+    '*********************************************************************************
+    '　機能：   入力された給与・ボーナスが数値として解釈できない場合、メッセージを表示して
+    '           入力をやり直させる
+    '　引数：   なし
+    '　戻値：   なし
+    '　備考：   なし
+    '*********************************************************************************
+    Private Sub txtSalaryBonus_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtSalary.Validating, txtBonus.Validating
+        Dim objTextBox As TextBox = CType(sender, TextBox)
+        Try
+            Dim TargetAmount As Long = Long.Parse(objTextBox.Text, Globalization.NumberStyles.Currency)
+        Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
+            MessageBox.Show("数値で入力してください")
+            objTextBox.Text = ""
+            e.Cancel = True
+        End Try
     End Sub
 
     '*********************************************************************************

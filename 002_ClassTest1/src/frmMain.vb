@@ -18,15 +18,15 @@ Public Class frmMain
          Dim lstrWork As String = txtIncome.Text
          Dim lstrIncome As String
 
-         ' Only one leading "\" is removed, and the text must have at least one character or
-         ' Substring throws.
+         ' Only one leading "\" is removed; txtIncome_Validating has already turned away empty
+         ' text, which Substring would throw on.
          If lstrWork.Substring(0, 1) = "\" Then
             lstrIncome = lstrWork.Substring(1)
          Else
             lstrIncome = lstrWork
          End If
 
-         .plngIncome = Long.Parse(lstrIncome)
+         .plngIncome = Long.Parse(lstrIncome, Globalization.NumberStyles.Currency)
 
       End With
    End Sub
@@ -57,7 +57,7 @@ Public Class frmMain
    End Sub
 
    Private Sub btnSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSet.Click
-      mprcPropertySet()
+      If ValidateChildren() Then mprcPropertySet()
    End Sub
 
    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
@@ -95,8 +95,8 @@ Public Class frmMain
 
    Private Sub txtIncome_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtIncome.Validating
       Try
-         Dim llngIncome As Long = Long.Parse(txtIncome.Text)
-      Catch ex As FormatException
+         Dim llngIncome As Long = Long.Parse(txtIncome.Text, Globalization.NumberStyles.Currency)
+      Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
          MessageBox.Show("数値で入力してください")
          txtIncome.Text = ""
          e.Cancel = True
