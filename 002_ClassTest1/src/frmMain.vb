@@ -85,7 +85,7 @@ Public Class frmMain
    ''' </summary>
    Private Sub txtBirthday_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtBirthday.Validating
       Try
-         Dim lteBirth As Date = Date.Parse(txtBirthday.Text)
+         Dim ldteBirth As Date = Date.Parse(txtBirthday.Text)
       Catch ex As FormatException
          MessageBox.Show("「yyyy/mm/dd」の形式で入力してください")
          txtBirthday.Text = ""
